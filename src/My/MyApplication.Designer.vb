@@ -1,0 +1,6 @@
+Namespace My
+    Partial Friend Class MyApplication
+        Public Sub New()
+        End Sub
+    End Class
+End Namespace
