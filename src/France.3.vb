@@ -8,11 +8,19 @@ Partial Class France
     Private Pays As String
     Private Montagne As String
     Private Ville As String
+    Private Mer As String
+    Private Fleuve As String
+    Private Joueur As String
+    Private Msg1 As String
+    Private MsgF As String
+    Private Reponse As MsgBoxResult
     ''' <summary>
     ''' Declare defaults to ANSI marshalling, which matches the PlaySoundA entry point. hModule is 0
     ''' because the sound is named by file, not by resource.
     ''' </summary>
     Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
+    Private Const SND_ASYNC As Integer = &H1
+    Private Const SND_FILENAME As Integer = &H20000
     ''' <summary>
     ''' OP is the number of the box expected next. NE counts every wrong tick in these handlers.
     ''' Each NFn becomes 1 on any wrong tick of box n, so it records that the box was missed, not
@@ -30,6 +38,8 @@ Partial Class France
     Private NF26 As Short
     Private NF27 As Short
     Private NF28, NF29, NF30 As Short
+    Private NF1, NF2, NF6, NF7, NF8, NF9, NF10, NF11, NF12, NF13, NF14, NF15, NF16, NF17, NF18, NF19 As Short
+    Private NF51, NF52, NF53, NF54 As Short
 
     ''' <summary>
     ''' On the correct path OP advances, the bar and score update and the box is hidden. On the

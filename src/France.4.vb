@@ -7,19 +7,8 @@ Partial Class France
     ''' that round is finished. NE counts errors. NFnn becomes 1 once marker nn has been counted as
     ''' a wrong click. The closing "As Short" applies to every name in the list.
     ''' </summary>
-    Dim NE, NT, OP, _
+    Dim NE, _
         NF4, NF31, NF32, NF33, NF34, NF35, NF36, NF37, NF38, NF39, NF40 As Short
-
-    ''' <summary>
-    ''' PlaySoundA is the ANSI entry point, so the file name is passed as an ANSI string. Every call
-    ''' passes &amp;H20001, which is SND_FILENAME (&amp;H20000) plus SND_ASYNC (&amp;H1). The name
-    ''' is read as a file path, and the call returns at once while the sound plays, so a click
-    ''' handler never waits for it. Because SND_NODEFAULT is not set, a missing file plays the
-    ''' system default sound instead of nothing.
-    ''' </summary>
-    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" _
-   (ByVal lpszSoundName As String, ByVal hModule As Integer, _
-      ByVal uFlags As Integer) As Integer
 
     ''' <summary>
     ''' Check31 is the right marker while OP = 31, when Objectif shows "Clermont-Ferrand". A right

@@ -6,13 +6,6 @@ Partial Friend Class France
 	Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' PlaySound flags &amp;H20001 are SND_FILENAME (&amp;H20000) and SND_ASYNC (&amp;H1). The name
-    ''' is read as a file path, relative to the current directory, and the call returns at once, so
-    ''' the click is not held up while the sound plays. The return value is ignored, so a missing
-    ''' sound file raises no error here.
-    ''' </summary>
-    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
-    ''' <summary>
     ''' There is one NF field per box. Each is set to 1 when its box is clicked wrongly.
     ''' </summary>
     Private NF5 As Short

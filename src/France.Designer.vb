@@ -1,6 +1,10 @@
 Partial Class France
     Inherits System.Windows.Forms.Form
 
+    Private components As System.ComponentModel.IContainer
+
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+
     Public WithEvents NOM As System.Windows.Forms.Label
 
     Public WithEvents Rubrique As System.Windows.Forms.Label
@@ -12,6 +16,8 @@ Partial Class France
     Public WithEvents Label1 As System.Windows.Forms.Label
 
     Public WithEvents Erreurs As System.Windows.Forms.Label
+
+    Public WithEvents Erreur As System.Windows.Forms.Label
 
     Public WithEvents Demande As System.Windows.Forms.Label
 

@@ -9,6 +9,12 @@ Partial Class France
 
 #Region " InitializeComponent() "
 
+    <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+        MyBase.New()
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+
     'REMARQUE : la procédure suivante est requise par le Concepteur Windows Forms
     'Elle peut être modifiée à l'aide du Concepteur Windows Forms.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
@@ -23,6 +29,7 @@ Partial Class France
         Me.sur = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.Erreurs = New System.Windows.Forms.Label
+        Me.Erreur = New System.Windows.Forms.Label
         Me.Demande = New System.Windows.Forms.Label
         Me.Objectif = New System.Windows.Forms.Label
         Me.Theme = New System.Windows.Forms.Label
@@ -191,6 +198,21 @@ Partial Class France
         Me.Erreurs.TabIndex = 22
         Me.Erreurs.Text = "Aucune erreur"
         Me.Erreurs.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'Erreur
+        '
+        Me.Erreur.BackColor = System.Drawing.Color.Red
+        Me.Erreur.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Erreur.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Erreur.ForeColor = System.Drawing.Color.Yellow
+        Me.Erreur.Location = New System.Drawing.Point(579, 105)
+        Me.Erreur.Name = "Erreur"
+        Me.Erreur.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Erreur.Size = New System.Drawing.Size(137, 24)
+        Me.Erreur.TabIndex = 79
+        Me.Erreur.Text = "ERREUR !"
+        Me.Erreur.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.Erreur.Visible = False
         '
         'Demande
         '
@@ -1247,6 +1269,7 @@ Partial Class France
         Me.Carte.Controls.Add(Me.Objectif)
         Me.Carte.Controls.Add(Me.Demande)
         Me.Carte.Controls.Add(Me.Erreurs)
+        Me.Carte.Controls.Add(Me.Erreur)
         Me.Carte.Controls.Add(Me.Label1)
         Me.Carte.Controls.Add(Me.sur)
         Me.Carte.Controls.Add(Me.Test)
