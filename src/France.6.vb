@@ -551,8 +551,7 @@ Partial Friend Class France
             End If
             OP += 1
             PB.Value = 6
-            ' OP has already advanced, so finding the sixth country displays " 7".
-            Note.Text = Str(OP)
+            Note.Text = Str(6)
             Check6.Visible = False
             DrapeauLuxembourg.Visible = True
         Else
@@ -608,7 +607,7 @@ Partial Friend Class France
             End If
             OP += 1
             PB.Value = 7
-            Note.Text = Str(OP)
+            Note.Text = Str(7)
             Check7.Visible = False
             DrapeauSuisse.Visible = True
         Else
@@ -661,7 +660,7 @@ Partial Friend Class France
             End If
             OP += 1
             PB.Value = 8
-            Note.Text = Str(OP)
+            Note.Text = Str(8)
             Check8.Visible = False
             Voilier.Visible = True
         Else
@@ -707,7 +706,8 @@ Partial Friend Class France
             If NF9 = 1 Then
             End If
             OP += 1
-            Note.Text = Str(OP)
+            PB.Value = 9
+            Note.Text = Str(9)
             Check9.Visible = False
             Coquille.Visible = True
         Else
