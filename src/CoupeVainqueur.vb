@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 Friend Class CoupeVainqueur
 	Inherits System.Windows.Forms.Form
-	Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
+	Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
 	Private Const SND_ASYNC As Integer = &H1
 	Private Const SND_FILENAME As Integer = &H20000
 	
