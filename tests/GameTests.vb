@@ -104,8 +104,8 @@ Public Class GameTests
 
     <Fact>
     Public Sub ReviseTheCities_Yes_ShowsTheMapUntilItCloses()
-        Dim france = Welcome("Lea")
-        Depart() : Find(1, 7) : Depart() : Find(8, 11) : Depart() : Find(12, 16) : Depart() : Find(17, 22)
+        PlayToTheCities(0)
+        Dim france = Forms.France
 
         Depart(DialogResult.Yes)
         Dim villes = Forms.VillesDeFrance

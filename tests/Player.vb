@@ -58,15 +58,20 @@ Friend Module Player
         End Using
     End Sub
 
-    ''' <summary>A session from the first DEPART to the summary, with mistakes on box 2 first.</summary>
-    Friend Sub PlaySession(mistakes As Integer)
+    ''' <summary>A session up to the last mountain found, with mistakes on box 2 first.</summary>
+    Friend Sub PlayToTheCities(mistakes As Integer)
         Welcome("Lea")
         Depart()
         For i = 1 To mistakes
             Click(Box(2))
         Next
-        Find(1, 7) : Depart() : Find(8, 11) : Depart() : Find(12, 16) : Depart() : Find(17, 22) : Depart()
-        Find(23, 54) : Depart()
+        Find(1, 7) : Depart() : Find(8, 11) : Depart() : Find(12, 16) : Depart() : Find(17, 22)
+    End Sub
+
+    ''' <summary>A whole session, on to the summary.</summary>
+    Friend Sub PlaySession(mistakes As Integer)
+        PlayToTheCities(mistakes)
+        Depart() : Find(23, 54) : Depart()
     End Sub
 
     ''' <summary>The lines that the winmm stand-in writes to standard error while action runs.</summary>
