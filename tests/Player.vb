@@ -85,6 +85,8 @@ Friend Module Player
         Finally
             dup2(saved, 2) : close(saved)
         End Try
-        Return IO.File.ReadAllText(path)
+        Dim asked = IO.File.ReadAllText(path)
+        IO.File.Delete(path)
+        Return asked
     End Function
 End Module
