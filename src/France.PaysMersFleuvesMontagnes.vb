@@ -59,7 +59,7 @@ Partial Friend Class France
             ' The flag value combines SND_FILENAME and SND_ASYNC of the Win32 PlaySound. The
             ' relative file name is therefore looked up from the working directory, and the call
             ' returns without waiting for the sound to end. The return value is discarded.
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             ' Indeterminate marks the marker as wrongly clicked while keeping it visible and
             ' clickable for a later try.
             Erreur.Visible = True : Check1.CheckState = System.Windows.Forms.CheckState.Indeterminate
@@ -111,7 +111,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 2 : Note.Text = Str(2) : Check2.Visible = False : DrapeauBelge.Visible = True
         Else
             NE += 1 : NF2 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check2.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -155,7 +155,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 10 : Note.Text = Str(10) : Check10.Visible = False : Dauphin.Visible = True
         Else
             NewMethod() : NF10 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check10.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -188,7 +188,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 11 : Note.Text = Str(11) : Check11.Visible = False : Phoque.Visible = True
         Else
             NewMethod() : NF11 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check11.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -224,7 +224,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 12 : Note.Text = Str(12) : Check12.Visible = False
         Else
             NewMethod() : NF12 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check12.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -262,7 +262,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 13 : Note.Text = Str(13) : Check13.Visible = False
         Else
             NewMethod() : NF13 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check13.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -297,7 +297,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 14 : Note.Text = Str(14) : Check14.Visible = False
         Else
             NewMethod() : NF14 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check14.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -332,7 +332,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 15 : Note.Text = Str(15) : Check15.Visible = False
         Else
             NewMethod() : NF15 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check15.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -367,7 +367,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 16 : Note.Text = Str(16) : Check16.Visible = False
         Else
             NewMethod() : NF16 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check16.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -406,7 +406,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 17 : Note.Text = Str(17) : Check17.Visible = False
         Else
             NE += 1 : NF17 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check17.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -446,7 +446,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 18 : Note.Text = Str(18) : Check18.Visible = False
         Else
             NE += 1 : NF18 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check18.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -484,7 +484,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 19 : Note.Text = Str(19) : Check19.Visible = False
         Else
             NE += 1 : NF19 = 1
-            ignore = PlaySound("Batterie.wav", 0, &H20001)
+            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check19.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"

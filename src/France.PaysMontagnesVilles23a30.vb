@@ -69,12 +69,11 @@ FALSE3:
 
         NE += 1
         NF3 = 1
-        ' &H20001 combines SND_FILENAME (&H20000), which makes the string a file path, with
-        ' SND_ASYNC (&H1), which returns at once so the form does not freeze while the sound
-        ' plays. The path is relative, so it resolves against the current working directory. The
+        ' SND_FILENAME makes the string a file path, and SND_ASYNC returns at once so the form
+        ' does not freeze while the sound plays. The path is relative, so it resolves against the current working directory. The
         ' return value is ignored, so a missing sound file does not stop the rest of the error
         ' handling.
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         ' Setting CheckState in code raises CheckStateChanged but not Click, so this does not
         ' re-enter the handler. The box stays visible, and each further wrong click on it adds to
@@ -114,7 +113,7 @@ TRUE20:
 FALSE20:
         NE += 1
         NF20 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check20.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -147,7 +146,7 @@ TRUE21:
 FALSE21:
         NE += 1
         NF21 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check21.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -178,7 +177,7 @@ TRUE22:
 FALSE22:
         NE += 1
         NF22 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check22.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -208,7 +207,7 @@ TRUE23:
 FALSE23:
         NE += 1
         NF23 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check23.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -270,7 +269,7 @@ TRUE24:
 FALSE24:
         NE += 1
         NF24 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check24.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -327,7 +326,7 @@ TRUE25:
 FALSE25:
         NE += 1
         NF25 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check25.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -384,7 +383,7 @@ TRUE26:
 FALSE26:
         NE += 1
         NF26 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check26.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -441,7 +440,7 @@ TRUE27:
 FALSE27:
         NE += 1
         NF27 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check27.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -498,7 +497,7 @@ TRUE28:
 FALSE28:
         NE += 1
         NF28 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check28.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -555,7 +554,7 @@ TRUE29:
 FALSE29:
         NE += 1
         NF29 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check29.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -613,7 +612,7 @@ TRUE30:
 FALSE30:
         NE += 1
         NF30 = 1
-        PlaySound("Batterie.wav", 0, &H20001)
+        PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
         Check30.CheckState() = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"

@@ -27,7 +27,7 @@ Partial Class France
         ' While NF31 is 1, further wrong clicks on this marker skip the count, the sound and the
         ' Indeterminate mark. As a result, NE grows by at most one per marker.
         If NF31 = 1 Then GoTo left1
-        NE = NE + 1 : NF31 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF31 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         ' The Indeterminate state leaves a visible mark on a marker that has already been clicked
         ' wrongly.
         Erreur.Visible = True : Check31.CheckState = CheckState.Indeterminate
@@ -93,7 +93,7 @@ left3:
         Erreur.Visible = False
         If OP = 32 Then GoTo left0
         If NF32 = 1 Then GoTo left1
-        NE = NE + 1 : NF32 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF32 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check32.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -146,7 +146,7 @@ left3:
         Erreur.Visible = False
         If OP = 33 Then GoTo left0
         If NF33 = 1 Then GoTo left1
-        NE = NE + 1 : NF33 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF33 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check33.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -199,7 +199,7 @@ left3:
         Erreur.Visible = False
         If OP = 34 Then GoTo left0
         If NF34 = 1 Then GoTo left1
-        NE = NE + 1 : NF34 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF34 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check34.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -252,7 +252,7 @@ left3:
         Erreur.Visible = False
         If OP = 35 Then GoTo left0
         If NF35 = 1 Then GoTo left1
-        NE = NE + 1 : NF35 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF35 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check35.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -305,7 +305,7 @@ left3:
         Erreur.Visible = False
         If OP = 36 Then GoTo left0
         If NF36 = 1 Then GoTo left1
-        NE = NE + 1 : NF36 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF36 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check36.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -358,7 +358,7 @@ left3:
         Erreur.Visible = False
         If OP = 37 Then GoTo left0
         If NF37 = 1 Then GoTo left1
-        NE = NE + 1 : NF37 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF37 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check37.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -411,7 +411,7 @@ left3:
         Erreur.Visible = False
         If OP = 38 Then GoTo left0
         If NF38 = 1 Then GoTo left1
-        NE = NE + 1 : NF38 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF38 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check38.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -464,7 +464,7 @@ left3:
         Erreur.Visible = False
         If OP = 39 Then GoTo left0
         If NF39 = 1 Then GoTo left1
-        NE = NE + 1 : NF39 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF39 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check39.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -519,7 +519,7 @@ left3:
         Erreur.Visible = False
         If OP = 4 Then GoTo left0
         If NF4 = 1 Then GoTo left1
-        NE = NE + 1 : NF4 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF4 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check4.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
@@ -552,7 +552,7 @@ left3:
         Erreur.Visible = False
         If OP = 40 Then GoTo left0
         If NF40 = 1 Then GoTo left1
-        NE = NE + 1 : NF40 = 1 : PlaySound("Batterie.wav", 0, &H20001)
+        NE = NE + 1 : NF40 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check40.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"

@@ -48,7 +48,7 @@ Partial Friend Class France
             ' This marks the box as clicked wrongly at least once. It is set to 1 here and never
             ' cleared in this handler.
             NF41 = 1
-			PlaySound("Batterie.wav", 0, &H20001)
+			PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             ' The wrong box is left in the indeterminate (greyed) state as a visible mark of the
             ' mistake.
@@ -126,7 +126,7 @@ Partial Friend Class France
 		Else 
             NE += 1
             NF42 = 1
-			PlaySound("Batterie.wav", 0, &H20001)
+			PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check42.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -191,7 +191,7 @@ Partial Friend Class France
         Else
             NE += 1
             NF43 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check43.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -256,7 +256,7 @@ Partial Friend Class France
 		Else
             NE += 1
             NF44 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check44.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -321,7 +321,7 @@ Partial Friend Class France
 		Else
             NE += 1
             NF45 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check45.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -386,7 +386,7 @@ Partial Friend Class France
 		Else
             NE += 1
             NF46 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check46.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -451,7 +451,7 @@ Partial Friend Class France
 		Else
             NE += 1
             NF47 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check47.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -516,7 +516,7 @@ Partial Friend Class France
 		Else
             NE += 1
             NF48 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check48.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -581,7 +581,7 @@ Partial Friend Class France
 		Else
             NE += 1
             NF49 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check49.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -649,7 +649,7 @@ Partial Friend Class France
 		Else
             NE += 1
             NF5 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check5.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
@@ -694,7 +694,7 @@ Partial Friend Class France
 		Else
             NE += 1
             NF50 = 1
-            PlaySound("Batterie.wav", 0, &H20001)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True
             Check50.CheckState = Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then
