@@ -7,15 +7,12 @@ Friend Class CoupeVainqueur
 	Private Const SND_FILENAME As Integer = &H20000
 	
 	Private Sub CoupeVainqueur_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		Dim Sound As String
-		Sound = "Marseillaise.wav"
 		' Asynchronous so Load returns and the window shows while the anthem plays.
-		Call PlaySound(Sound, 0, SND_ASYNC Or SND_FILENAME)
+		Call PlaySound("Marseillaise.wav", 0, SND_ASYNC Or SND_FILENAME)
 	End Sub
 	
 	Private Sub CoupeVainqueur_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-		Dim Sound As String
-		' Sound is Nothing, so this stops any sound still playing.
-		Call PlaySound(Sound, 0, 0)
+		' A null sound name stops any sound still playing.
+		Call PlaySound(vbNullString, 0, 0)
 	End Sub
 End Class

@@ -41,8 +41,6 @@ Partial Friend Class France
     ''' click on any other marker is an error.
     ''' </summary>
     Private Sub Check1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check1.Click
-        Dim ignore As Object
-
         ' Hidden on every click so the error message only ever reflects the most recent click.
         Erreur.Visible = False
         If OP = 1 Then
@@ -59,7 +57,7 @@ Partial Friend Class France
             ' The flag value combines SND_FILENAME and SND_ASYNC of the Win32 PlaySound. The
             ' relative file name is therefore looked up from the working directory, and the call
             ' returns without waiting for the sound to end. The return value is discarded.
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             ' Indeterminate marks the marker as wrongly clicked while keeping it visible and
             ' clickable for a later try.
             Erreur.Visible = True : Check1.CheckState = System.Windows.Forms.CheckState.Indeterminate
@@ -102,8 +100,6 @@ Partial Friend Class France
         End If
     End Sub
     Private Sub Check2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 2 Then
             If NF2 = 1 Then
@@ -111,7 +107,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 2 : Note.Text = Str(2) : Check2.Visible = False : DrapeauBelge.Visible = True
         Else
             NE += 1 : NF2 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check2.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -146,8 +142,6 @@ Partial Friend Class France
     ''' Sea stage, with the same pattern: targets run from OP 9 to 11, and the stage ends at OP 12.
     ''' </summary>
     Private Sub Check10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check10.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 10 Then
             If NF10 = 1 Then
@@ -155,7 +149,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 10 : Note.Text = Str(10) : Check10.Visible = False : Dauphin.Visible = True
         Else
             NewMethod() : NF10 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check10.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -179,8 +173,6 @@ Partial Friend Class France
         End If
     End Sub
     Private Sub Check11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check11.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 11 Then
             If NF11 = 1 Then
@@ -188,7 +180,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 11 : Note.Text = Str(11) : Check11.Visible = False : Phoque.Visible = True
         Else
             NewMethod() : NF11 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check11.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -215,8 +207,6 @@ Partial Friend Class France
     ''' OP to 13, so the river names take over as objectives.
     ''' </summary>
     Private Sub Check12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check12.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 12 Then
             If NF12 = 1 Then
@@ -224,7 +214,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 12 : Note.Text = Str(12) : Check12.Visible = False
         Else
             NewMethod() : NF12 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check12.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -253,8 +243,6 @@ Partial Friend Class France
         End If
     End Sub
     Private Sub Check13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check13.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 13 Then
             If NF13 = 1 Then
@@ -262,7 +250,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 13 : Note.Text = Str(13) : Check13.Visible = False
         Else
             NewMethod() : NF13 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check13.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -288,8 +276,6 @@ Partial Friend Class France
         End If
     End Sub
     Private Sub Check14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check14.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 14 Then
             If NF14 = 1 Then
@@ -297,7 +283,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 14 : Note.Text = Str(14) : Check14.Visible = False
         Else
             NewMethod() : NF14 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check14.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -323,8 +309,6 @@ Partial Friend Class France
         End If
     End Sub
     Private Sub Check15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check15.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 15 Then
             If NF15 = 1 Then
@@ -332,7 +316,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 15 : Note.Text = Str(15) : Check15.Visible = False
         Else
             NewMethod() : NF15 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check15.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -358,8 +342,6 @@ Partial Friend Class France
         End If
     End Sub
     Private Sub Check16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check16.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 16 Then
             If NF16 = 1 Then
@@ -367,7 +349,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 16 : Note.Text = Str(16) : Check16.Visible = False
         Else
             NewMethod() : NF16 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check16.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -397,8 +379,6 @@ Partial Friend Class France
     ''' starts the mountain names.
     ''' </summary>
     Private Sub Check17_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check17.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 17 Then
             If NF17 = 1 Then
@@ -406,7 +386,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 17 : Note.Text = Str(17) : Check17.Visible = False
         Else
             NE += 1 : NF17 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check17.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -437,8 +417,6 @@ Partial Friend Class France
         End If
     End Sub
     Private Sub Check18_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check18.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 18 Then
             If NF18 = 1 Then
@@ -446,7 +424,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 18 : Note.Text = Str(18) : Check18.Visible = False
         Else
             NE += 1 : NF18 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check18.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
@@ -475,8 +453,6 @@ Partial Friend Class France
         End If
     End Sub
     Private Sub Check19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check19.Click
-        Dim ignore As Object
-
         Erreur.Visible = False
         If OP = 19 Then
             If NF19 = 1 Then
@@ -484,7 +460,7 @@ Partial Friend Class France
             OP += 1 : PB.Value = 19 : Note.Text = Str(19) : Check19.Visible = False
         Else
             NE += 1 : NF19 = 1
-            ignore = PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
+            PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check19.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
             If NE > 1 Then Erreurs.Text = Str(NE) & " erreurs"
