@@ -32,7 +32,7 @@ Partial Friend Class France
     ''' Counts one more error. The handlers use this and a direct NE += 1 interchangeably, so both
     ''' must keep changing the same counter.
     ''' </summary>
-    Private Sub NewMethod()
+    Private Sub CompteErreur()
         NE += 1
     End Sub
     ''' <summary>
@@ -53,7 +53,7 @@ Partial Friend Class France
         Else
             ' Sets this marker's error flag. NE is at least 1 after this line, which the two
             ' message tests below rely on.
-            NewMethod() : NF1 = 1
+            CompteErreur() : NF1 = 1
             ' The flag value combines SND_FILENAME and SND_ASYNC of the Win32 PlaySound. The
             ' relative file name is therefore looked up from the working directory, and the call
             ' returns without waiting for the sound to end. The return value is discarded.
@@ -148,7 +148,7 @@ Partial Friend Class France
             End If
             OP += 1 : PB.Value = 10 : Note.Text = Str(10) : Check10.Visible = False : Dauphin.Visible = True
         Else
-            NewMethod() : NF10 = 1
+            CompteErreur() : NF10 = 1
             PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check10.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -179,7 +179,7 @@ Partial Friend Class France
             End If
             OP += 1 : PB.Value = 11 : Note.Text = Str(11) : Check11.Visible = False : Phoque.Visible = True
         Else
-            NewMethod() : NF11 = 1
+            CompteErreur() : NF11 = 1
             PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check11.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -213,7 +213,7 @@ Partial Friend Class France
             End If
             OP += 1 : PB.Value = 12 : Note.Text = Str(12) : Check12.Visible = False
         Else
-            NewMethod() : NF12 = 1
+            CompteErreur() : NF12 = 1
             PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check12.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -249,7 +249,7 @@ Partial Friend Class France
             End If
             OP += 1 : PB.Value = 13 : Note.Text = Str(13) : Check13.Visible = False
         Else
-            NewMethod() : NF13 = 1
+            CompteErreur() : NF13 = 1
             PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check13.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -282,7 +282,7 @@ Partial Friend Class France
             End If
             OP += 1 : PB.Value = 14 : Note.Text = Str(14) : Check14.Visible = False
         Else
-            NewMethod() : NF14 = 1
+            CompteErreur() : NF14 = 1
             PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check14.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -315,7 +315,7 @@ Partial Friend Class France
             End If
             OP += 1 : PB.Value = 15 : Note.Text = Str(15) : Check15.Visible = False
         Else
-            NewMethod() : NF15 = 1
+            CompteErreur() : NF15 = 1
             PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check15.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
@@ -348,7 +348,7 @@ Partial Friend Class France
             End If
             OP += 1 : PB.Value = 16 : Note.Text = Str(16) : Check16.Visible = False
         Else
-            NewMethod() : NF16 = 1
+            CompteErreur() : NF16 = 1
             PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
             Erreur.Visible = True : Check16.CheckState = System.Windows.Forms.CheckState.Indeterminate
             If NE = 1 Then Erreurs.Text = "Une erreur"
