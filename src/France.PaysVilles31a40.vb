@@ -23,10 +23,10 @@ Partial Class France
         Erreur.Visible = False
         ' The target test comes before the NF31 test, so a marker already flagged wrong is still
         ' accepted once it becomes the target.
-        If OP = 31 Then GoTo left0
+        If OP = 31 Then GoTo Juste
         ' While NF31 is 1, further wrong clicks on this marker skip the count, the sound and the
         ' Indeterminate mark. As a result, NE grows by at most one per marker.
-        If NF31 = 1 Then GoTo left1
+        If NF31 = 1 Then GoTo Suite
         NE = NE + 1 : NF31 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         ' The Indeterminate state leaves a visible mark on a marker that has already been clicked
         ' wrongly.
@@ -35,14 +35,14 @@ Partial Class France
         ' erreurs". The singular text is used only when NE is exactly 1.
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         ' PB.Value is set to the marker's own number, not a count of answers. ProgressBar throws
         ' if Value falls outside Minimum..Maximum, so PB's range must cover every marker number.
         ' OP must go up before the lookup below, or Objectif would keep naming the target just
         ' found.
         OP = OP + 1 : PB.Value = 31 : Note.Text = Str(31) : Check31.Visible = False
-left1:
+Suite:
         ' This lookup runs after both branches. After a right click it names the new target, and
         ' after a wrong click it repeats the current one. When OP is outside 23 to 54, Ville keeps
         ' its previous value and that name is written again.
@@ -81,9 +81,9 @@ left1:
         Objectif.Text = Ville
         ' OP = 55 comes right after Toulouse (OP 54), so the last city has been found. Only then
         ' is NT set to 5 and DEPART shown with the closing text.
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -91,16 +91,16 @@ left3:
     ''' </summary>
     Private Sub Check32_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check32.Click
         Erreur.Visible = False
-        If OP = 32 Then GoTo left0
-        If NF32 = 1 Then GoTo left1
+        If OP = 32 Then GoTo Juste
+        If NF32 = 1 Then GoTo Suite
         NE = NE + 1 : NF32 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check32.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 32 : Note.Text = Str(32) : Check32.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -134,9 +134,9 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -144,16 +144,16 @@ left3:
     ''' </summary>
     Private Sub Check33_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check33.Click
         Erreur.Visible = False
-        If OP = 33 Then GoTo left0
-        If NF33 = 1 Then GoTo left1
+        If OP = 33 Then GoTo Juste
+        If NF33 = 1 Then GoTo Suite
         NE = NE + 1 : NF33 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check33.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 33 : Note.Text = Str(33) : Check33.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -187,9 +187,9 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -197,16 +197,16 @@ left3:
     ''' </summary>
     Private Sub Check34_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check34.Click
         Erreur.Visible = False
-        If OP = 34 Then GoTo left0
-        If NF34 = 1 Then GoTo left1
+        If OP = 34 Then GoTo Juste
+        If NF34 = 1 Then GoTo Suite
         NE = NE + 1 : NF34 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check34.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 34 : Note.Text = Str(34) : Check34.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -240,9 +240,9 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -250,16 +250,16 @@ left3:
     ''' </summary>
     Private Sub Check35_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check35.Click
         Erreur.Visible = False
-        If OP = 35 Then GoTo left0
-        If NF35 = 1 Then GoTo left1
+        If OP = 35 Then GoTo Juste
+        If NF35 = 1 Then GoTo Suite
         NE = NE + 1 : NF35 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check35.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 35 : Note.Text = Str(35) : Check35.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -293,9 +293,9 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -303,16 +303,16 @@ left3:
     ''' </summary>
     Private Sub Check36_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check36.Click
         Erreur.Visible = False
-        If OP = 36 Then GoTo left0
-        If NF36 = 1 Then GoTo left1
+        If OP = 36 Then GoTo Juste
+        If NF36 = 1 Then GoTo Suite
         NE = NE + 1 : NF36 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check36.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 36 : Note.Text = Str(36) : Check36.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -346,9 +346,9 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -356,16 +356,16 @@ left3:
     ''' </summary>
     Private Sub Check37_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check37.Click
         Erreur.Visible = False
-        If OP = 37 Then GoTo left0
-        If NF37 = 1 Then GoTo left1
+        If OP = 37 Then GoTo Juste
+        If NF37 = 1 Then GoTo Suite
         NE = NE + 1 : NF37 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check37.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 37 : Note.Text = Str(37) : Check37.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -399,9 +399,9 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -409,16 +409,16 @@ left3:
     ''' </summary>
     Private Sub Check38_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check38.Click
         Erreur.Visible = False
-        If OP = 38 Then GoTo left0
-        If NF38 = 1 Then GoTo left1
+        If OP = 38 Then GoTo Juste
+        If NF38 = 1 Then GoTo Suite
         NE = NE + 1 : NF38 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check38.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 38 : Note.Text = Str(38) : Check38.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -452,9 +452,9 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -462,16 +462,16 @@ left3:
     ''' </summary>
     Private Sub Check39_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check39.Click
         Erreur.Visible = False
-        If OP = 39 Then GoTo left0
-        If NF39 = 1 Then GoTo left1
+        If OP = 39 Then GoTo Juste
+        If NF39 = 1 Then GoTo Suite
         NE = NE + 1 : NF39 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check39.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 39 : Note.Text = Str(39) : Check39.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -505,9 +505,9 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -517,18 +517,18 @@ left3:
     ''' </summary>
     Private Sub Check4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check4.Click
         Erreur.Visible = False
-        If OP = 4 Then GoTo left0
-        If NF4 = 1 Then GoTo left1
+        If OP = 4 Then GoTo Juste
+        If NF4 = 1 Then GoTo Suite
         NE = NE + 1 : NF4 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check4.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         ' PB.Value becomes 4 here. The bar follows marker numbers, so the country round fills only
         ' its low end.
         OP = OP + 1 : PB.Value = 4 : Note.Text = Str(4) : Check4.Visible = False : DrapeauAnglais.Visible = True
-left1:
+Suite:
         ' Pays keeps its previous value when OP is outside 2 to 7.
         If OP = 2 Then Pays = "Belgique"
         If OP = 3 Then Pays = "Espagne"
@@ -539,9 +539,9 @@ left1:
         Objectif.Text = Pays
         ' OP = 8 comes right after Suisse (OP 7) and ends the country round. NT becomes 2, and
         ' DEPART offers to go on.
-        If OP <> 8 Then GoTo left3
+        If OP <> 8 Then GoTo Fin
         NT = 2 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 
     ''' <summary>
@@ -550,16 +550,16 @@ left3:
     ''' </summary>
     Private Sub Check40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check40.Click
         Erreur.Visible = False
-        If OP = 40 Then GoTo left0
-        If NF40 = 1 Then GoTo left1
+        If OP = 40 Then GoTo Juste
+        If NF40 = 1 Then GoTo Suite
         NE = NE + 1 : NF40 = 1 : PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True : Check40.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
         If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
-        GoTo left1
-left0:
+        GoTo Suite
+Juste:
         OP = OP + 1 : PB.Value = 40 : Note.Text = Str(40) : Check40.Visible = False
-left1:
+Suite:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
         If OP = 25 Then Ville = "ARLES"
@@ -593,8 +593,8 @@ left1:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP <> 55 Then GoTo left3
+        If OP <> 55 Then GoTo Fin
         NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True
-left3:
+Fin:
     End Sub
 End Class
