@@ -63,7 +63,7 @@ TRUE3:
         ' Hiding the box stops further clicks on it, so a passed box cannot advance OP twice.
         Check3.Visible = False
         ' The Spanish flag appears only after a correct tick of this box.
-        DrapeauESpagnol.Visible() = True
+        DrapeauESpagnol.Visible = True
         GoTo FIN3
 FALSE3:
 
@@ -78,11 +78,11 @@ FALSE3:
         ' Setting CheckState in code raises CheckStateChanged but not Click, so this does not
         ' re-enter the handler. The box stays visible, and each further wrong click on it adds to
         ' NE again.
-        Check3.CheckState() = CheckState.Indeterminate
+        Check3.CheckState = CheckState.Indeterminate
         ' Once NE is at least 1, exactly one of these two lines applies. For NE = 2 the label
         ' reads " 2 erreurs", with the leading space coming from Str.
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN3:
         ' Names the country whose box is expected next. OP values 2 to 7 form the country stage.
         If OP = 2 Then Pays = "Belgique"
@@ -95,7 +95,7 @@ FIN3:
         ' In a single-line If, every colon-separated statement after Then belongs to the
         ' condition. NT, the button text, showing DEPART and Exit Sub all happen only when OP
         ' reaches 8, right after the box for OP = 7 is passed.
-        If OP = 8 Then NT = 2 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible() = True : Exit Sub
+        If OP = 8 Then NT = 2 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -115,9 +115,9 @@ FALSE20:
         NF20 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check20.CheckState() = CheckState.Indeterminate
+        Check20.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN20:
         ' Mountain prompts cover OP 18 to 22. Box 20 answers the Massif Central entry.
         If OP = 18 Then Montagne = "Corse - Monte Cinto 2706m"
@@ -127,7 +127,7 @@ FIN20:
         If OP = 22 Then Montagne = "Vosges - Grand Ballon 1424m"
         Objectif.Text = Montagne
         ' Same single-line If rule as in Check3_Click: all four statements run only when OP = 23.
-        If OP = 23 Then NT = 5 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible() = True : Exit Sub
+        If OP = 23 Then NT = 5 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -148,9 +148,9 @@ FALSE21:
         NF21 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check21.CheckState() = CheckState.Indeterminate
+        Check21.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN21:
         If OP = 18 Then Montagne = "Corse - Monte Cinto 2706m"
         If OP = 19 Then Montagne = "Jura - Crêt de la Neige 1723m"
@@ -158,7 +158,7 @@ FIN21:
         If OP = 21 Then Montagne = "Pyrénées - Mont Vignemale 3298m"
         If OP = 22 Then Montagne = "Vosges - Grand Ballon 1424m"
         Objectif.Text = Montagne
-        If OP = 23 Then NT = 5 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible() = True : Exit Sub
+        If OP = 23 Then NT = 5 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -179,9 +179,9 @@ FALSE22:
         NF22 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check22.CheckState() = CheckState.Indeterminate
+        Check22.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN22:
         If OP = 18 Then Montagne = "Corse - Monte Cinto 2706m"
         If OP = 19 Then Montagne = "Jura - Crêt de la Neige 1723m"
@@ -189,7 +189,7 @@ FIN22:
         If OP = 21 Then Montagne = "Pyrénées - Mont Vignemale 3298m"
         If OP = 22 Then Montagne = "Vosges - Grand Ballon 1424m"
         Objectif.Text = Montagne
-        If OP = 23 Then NT = 5 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible() = True : Exit Sub
+        If OP = 23 Then NT = 5 : DEPART.Text = " Clique ici pour passer à la suite" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -209,9 +209,9 @@ FALSE23:
         NF23 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check23.CheckState() = CheckState.Indeterminate
+        Check23.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN23:
         ' City prompts cover OP 23 to 54, one per city, and OP = 55 ends the session. A correct
         ' tick of box 23 makes OP 24 and shows "Amiens". This list is repeated in every city
@@ -251,7 +251,7 @@ FIN23:
         Objectif.Text = Ville
         ' Here the button offers to end the session. NT gets the same value 5 as at the end of the
         ' mountain stage.
-        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible() = True : Exit Sub
+        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -271,9 +271,9 @@ FALSE24:
         NF24 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check24.CheckState() = CheckState.Indeterminate
+        Check24.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN24:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
@@ -308,7 +308,7 @@ FIN24:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible() = True : Exit Sub
+        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -328,9 +328,9 @@ FALSE25:
         NF25 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check25.CheckState() = CheckState.Indeterminate
+        Check25.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN25:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
@@ -365,7 +365,7 @@ FIN25:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible() = True : Exit Sub
+        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -385,9 +385,9 @@ FALSE26:
         NF26 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check26.CheckState() = CheckState.Indeterminate
+        Check26.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN26:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
@@ -422,7 +422,7 @@ FIN26:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible() = True : Exit Sub
+        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -442,9 +442,9 @@ FALSE27:
         NF27 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check27.CheckState() = CheckState.Indeterminate
+        Check27.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN27:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
@@ -479,7 +479,7 @@ FIN27:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible() = True : Exit Sub
+        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -499,9 +499,9 @@ FALSE28:
         NF28 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check28.CheckState() = CheckState.Indeterminate
+        Check28.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN28:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
@@ -536,7 +536,7 @@ FIN28:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible() = True : Exit Sub
+        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -556,9 +556,9 @@ FALSE29:
         NF29 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check29.CheckState() = CheckState.Indeterminate
+        Check29.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN29:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
@@ -593,7 +593,7 @@ FIN29:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible() = True : Exit Sub
+        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True : Exit Sub
     End Sub
 
     ''' <summary>
@@ -614,9 +614,9 @@ FALSE30:
         NF30 = 1
         PlaySound("Batterie.wav", 0, SND_ASYNC Or SND_FILENAME)
         Erreur.Visible = True
-        Check30.CheckState() = CheckState.Indeterminate
+        Check30.CheckState = CheckState.Indeterminate
         If NE = 1 Then Erreurs.Text = "Une erreur"
-        If NE > 1 Then Erreurs.Text = Str(NE) + " " + "erreurs"
+        If NE > 1 Then Erreurs.Text = Str(NE) + " erreurs"
 FIN30:
         If OP = 23 Then Ville = "Ajaccio"
         If OP = 24 Then Ville = "Amiens"
@@ -651,7 +651,7 @@ FIN30:
         If OP = 53 Then Ville = "Toulon"
         If OP = 54 Then Ville = "Toulouse"
         Objectif.Text = Ville
-        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible() = True : Exit Sub
+        If OP = 55 Then NT = 5 : DEPART.Text = " Clique ici pour terminer cette session" : DEPART.Visible = True : Exit Sub
     End Sub
 
 End Class
