@@ -44,8 +44,6 @@ Partial Friend Class France
         ' Hidden on every click so the error message only ever reflects the most recent click.
         Erreur.Visible = False
         If OP = 1 Then
-            If NF1 = 1 Then
-            End If
             ' OP moves on before the name lookup below, so that lookup picks the next target. The
             ' marker is hidden so a found target cannot be answered twice. The bar and Note both
             ' show N; Str(1) gives " 1", with a leading space.
@@ -102,8 +100,6 @@ Partial Friend Class France
     Private Sub Check2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.Click
         Erreur.Visible = False
         If OP = 2 Then
-            If NF2 = 1 Then
-            End If
             OP += 1 : PB.Value = 2 : Note.Text = Str(2) : Check2.Visible = False : DrapeauBelge.Visible = True
         Else
             NE += 1 : NF2 = 1
@@ -144,8 +140,6 @@ Partial Friend Class France
     Private Sub Check10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check10.Click
         Erreur.Visible = False
         If OP = 10 Then
-            If NF10 = 1 Then
-            End If
             OP += 1 : PB.Value = 10 : Note.Text = Str(10) : Check10.Visible = False : Dauphin.Visible = True
         Else
             CompteErreur() : NF10 = 1
@@ -175,8 +169,6 @@ Partial Friend Class France
     Private Sub Check11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check11.Click
         Erreur.Visible = False
         If OP = 11 Then
-            If NF11 = 1 Then
-            End If
             OP += 1 : PB.Value = 11 : Note.Text = Str(11) : Check11.Visible = False : Phoque.Visible = True
         Else
             CompteErreur() : NF11 = 1
@@ -209,8 +201,6 @@ Partial Friend Class France
     Private Sub Check12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check12.Click
         Erreur.Visible = False
         If OP = 12 Then
-            If NF12 = 1 Then
-            End If
             OP += 1 : PB.Value = 12 : Note.Text = Str(12) : Check12.Visible = False
         Else
             CompteErreur() : NF12 = 1
@@ -245,8 +235,6 @@ Partial Friend Class France
     Private Sub Check13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check13.Click
         Erreur.Visible = False
         If OP = 13 Then
-            If NF13 = 1 Then
-            End If
             OP += 1 : PB.Value = 13 : Note.Text = Str(13) : Check13.Visible = False
         Else
             CompteErreur() : NF13 = 1
@@ -278,8 +266,6 @@ Partial Friend Class France
     Private Sub Check14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check14.Click
         Erreur.Visible = False
         If OP = 14 Then
-            If NF14 = 1 Then
-            End If
             OP += 1 : PB.Value = 14 : Note.Text = Str(14) : Check14.Visible = False
         Else
             CompteErreur() : NF14 = 1
@@ -311,8 +297,6 @@ Partial Friend Class France
     Private Sub Check15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check15.Click
         Erreur.Visible = False
         If OP = 15 Then
-            If NF15 = 1 Then
-            End If
             OP += 1 : PB.Value = 15 : Note.Text = Str(15) : Check15.Visible = False
         Else
             CompteErreur() : NF15 = 1
@@ -344,8 +328,6 @@ Partial Friend Class France
     Private Sub Check16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check16.Click
         Erreur.Visible = False
         If OP = 16 Then
-            If NF16 = 1 Then
-            End If
             OP += 1 : PB.Value = 16 : Note.Text = Str(16) : Check16.Visible = False
         Else
             CompteErreur() : NF16 = 1
@@ -381,8 +363,6 @@ Partial Friend Class France
     Private Sub Check17_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check17.Click
         Erreur.Visible = False
         If OP = 17 Then
-            If NF17 = 1 Then
-            End If
             OP += 1 : PB.Value = 17 : Note.Text = Str(17) : Check17.Visible = False
         Else
             NE += 1 : NF17 = 1
@@ -419,8 +399,6 @@ Partial Friend Class France
     Private Sub Check18_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check18.Click
         Erreur.Visible = False
         If OP = 18 Then
-            If NF18 = 1 Then
-            End If
             OP += 1 : PB.Value = 18 : Note.Text = Str(18) : Check18.Visible = False
         Else
             NE += 1 : NF18 = 1
@@ -455,8 +433,6 @@ Partial Friend Class France
     Private Sub Check19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check19.Click
         Erreur.Visible = False
         If OP = 19 Then
-            If NF19 = 1 Then
-            End If
             OP += 1 : PB.Value = 19 : Note.Text = Str(19) : Check19.Visible = False
         Else
             NE += 1 : NF19 = 1

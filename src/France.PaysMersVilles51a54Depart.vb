@@ -10,8 +10,6 @@ Partial Friend Class France
         ' Hidden at the start of every click, so the error marker reflects only the latest click.
         Erreur.Visible = False
         If OP = 51 Then
-            If NF51 = 1 Then
-            End If
             ' OP advances before the city lookup below, so Objectif shows the next city rather
             ' than the one just found.
             OP += 1
@@ -157,8 +155,6 @@ Partial Friend Class France
         Erreur.Visible = False
         ' Only a click while objective 52 is asked advances OP.
         If OP = 52 Then
-            If NF52 = 1 Then
-            End If
             OP += 1
             PB.Value = 52
             Note.Text = Str(52)
@@ -286,8 +282,6 @@ Partial Friend Class France
     Private Sub Check53_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Check53.Click
         Erreur.Visible = False
         If OP = 53 Then
-            If NF53 = 1 Then
-            End If
             OP += 1
             PB.Value = 53
             Note.Text = Str(53)
@@ -416,8 +410,6 @@ Partial Friend Class France
 
         Erreur.Visible = False
         If OP = 54 Then
-            If NF54 = 1 Then
-            End If
             OP += 1
             PB.Value = 54
             Note.Text = Str(54)
@@ -547,8 +539,6 @@ Partial Friend Class France
     Private Sub Check6_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Check6.Click
         Erreur.Visible = False
         If OP = 6 Then
-            If NF6 = 1 Then
-            End If
             OP += 1
             PB.Value = 6
             Note.Text = Str(6)
@@ -603,8 +593,6 @@ Partial Friend Class France
     Private Sub Check7_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Check7.Click
         Erreur.Visible = False
         If OP = 7 Then
-            If NF7 = 1 Then
-            End If
             OP += 1
             PB.Value = 7
             Note.Text = Str(7)
@@ -656,8 +644,6 @@ Partial Friend Class France
 
         Erreur.Visible = False
         If OP = 8 Then
-            If NF8 = 1 Then
-            End If
             OP += 1
             PB.Value = 8
             Note.Text = Str(8)
@@ -703,8 +689,6 @@ Partial Friend Class France
     Private Sub Check9_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Check9.Click
         Erreur.Visible = False
         If OP = 9 Then
-            If NF9 = 1 Then
-            End If
             OP += 1
             PB.Value = 9
             Note.Text = Str(9)

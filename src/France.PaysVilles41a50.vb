@@ -29,9 +29,6 @@ Partial Friend Class France
 		' wrong.
 		Erreur.Visible = False
 		If OP = 41 Then
-			If NF41 = 1 Then
-			End If 
-
             OP += 1
             ' ProgressBar throws ArgumentOutOfRangeException when Value lies outside
             ' Minimum..Maximum, so PB.Maximum must be at least 50, the highest box number set in
@@ -116,9 +113,6 @@ Partial Friend Class France
 	Private Sub Check42_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check42.Click
 		Erreur.Visible = False
 		If OP = 42 Then
-			If NF42 = 1 Then
-			End If 
-
             OP += 1
             PB.Value = 42
 			Note.Text = Str(42)
@@ -181,9 +175,6 @@ Partial Friend Class France
 	Private Sub Check43_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check43.Click
 		Erreur.Visible = False
 		If OP = 43 Then
-			If NF43 = 1 Then
-			End If 
-
             OP += 1
             PB.Value = 43
 			Note.Text = Str(43)
@@ -246,9 +237,6 @@ Partial Friend Class France
 	Private Sub Check44_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check44.Click
 		Erreur.Visible = False
 		If OP = 44 Then
-			If NF44 = 1 Then
-			End If
-
             OP += 1
             PB.Value = 44
 			Note.Text = Str(44)
@@ -311,9 +299,6 @@ Partial Friend Class France
 	Private Sub Check45_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check45.Click
 		Erreur.Visible = False
 		If OP = 45 Then
-			If NF45 = 1 Then
-			End If
-
             OP += 1
             PB.Value = 45
 			Note.Text = Str(45)
@@ -376,9 +361,6 @@ Partial Friend Class France
 	Private Sub Check46_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check46.Click
 		Erreur.Visible = False
 		If OP = 46 Then
-			If NF46 = 1 Then
-			End If
-
             OP += 1
             PB.Value = 46
 			Note.Text = Str(46)
@@ -441,9 +423,6 @@ Partial Friend Class France
 	Private Sub Check47_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check47.Click
 		Erreur.Visible = False
 		If OP = 47 Then
-			If NF47 = 1 Then
-			End If
-
             OP += 1
             PB.Value = 47
 			Note.Text = Str(47)
@@ -506,9 +485,6 @@ Partial Friend Class France
 	Private Sub Check48_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check48.Click
 		Erreur.Visible = False
 		If OP = 48 Then
-			If NF48 = 1 Then
-			End If
-
             OP += 1
             PB.Value = 48
 			Note.Text = Str(48)
@@ -571,9 +547,6 @@ Partial Friend Class France
 	Private Sub Check49_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check49.Click
 		Erreur.Visible = False
 		If OP = 49 Then
-			If NF49 = 1 Then
-			End If
-
             OP += 1
             PB.Value = 49
             Note.Text = Str(49)
@@ -637,9 +610,6 @@ Partial Friend Class France
 	Private Sub Check5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check5.Click
 		Erreur.Visible = False
 		If OP = 5 Then
-			If NF5 = 1 Then
-			End If
-
             OP += 1
             PB.Value = 5
             Note.Text = Str(5)
@@ -684,9 +654,6 @@ Partial Friend Class France
 	Private Sub Check50_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check50.Click
 		Erreur.Visible = False
 		If OP = 50 Then
-			If NF50 = 1 Then
-			End If
-
             OP += 1
             PB.Value = 50
 			Note.Text = Str(50)
